@@ -30,7 +30,7 @@ Public Class Kuiper
     Private variables As New Dictionary(Of String, String)
     ''' <summary>
     ''' These fields take the Output form's controls once, when this form is built, and every later
-    ''' call uses those same controls.
+    ''' call uses those same controls: Output's close button only hides that form.
     ''' </summary>
     Dim OutputBox = Output.OutputBox
     Dim CodeList = Output.CodeList

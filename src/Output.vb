@@ -10,7 +10,7 @@ Public Class Output
     End Sub
 
     Private Sub CloseWindow_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CloseWindow.Click
-        Close()
+        Hide()
     End Sub
     Private Sub MinimizeWindow_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MinimizeWindow.Click
         WindowState = FormWindowState.Minimized
