@@ -38,7 +38,7 @@ Public Class KuiperOpenFile
 
         ' True lets the reader pick the encoding from a byte order mark.
         Using streamReader As New StreamReader(openFile, True)
-            currentFileContents = streamReader.ReadLine
+            currentFileContents = streamReader.ReadToEnd
 
         End Using
 
