@@ -22,14 +22,14 @@ Public Class AddScriptDialog
 
     Private Sub CreateFileButton_Click(sender As Object, e As EventArgs) Handles CreateFileButton.Click
         Dim path As String
+        My.Computer.FileSystem.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\KuiperStudio\scripts\")
 
         ' The check is case-sensitive: "notes" and "notes.TXT" are saved as "notes.txt" and
         ' "notes.TXT.txt".
         If FileNameBox.Text.EndsWith(".txt") Then
             path = My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\KuiperStudio\scripts\" + FileNameBox.Text
             Dim creator As FileStream
-            ' File.Create replaces any file of the same name. The scripts folder must already
-            ' exist.
+            ' File.Create replaces any file of the same name.
             creator = File.Create(path)
             ' GetBytes never adds the byte-order mark, so the file has none.
             Dim writer As Byte() = New UTF8Encoding(True).GetBytes(ScriptBox.Text)

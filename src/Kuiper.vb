@@ -328,6 +328,9 @@ Public Class Kuiper
         Next
 
     End Sub
+    Private Sub NewFile_Click(sender As Object, e As EventArgs) Handles NewFile.Click
+        AddScriptDialog.Show()
+    End Sub
     Private Sub OpenFile_Click(sender As Object, e As EventArgs) Handles OpenFile.Click
         KuiperOpenFile.Show()
     End Sub

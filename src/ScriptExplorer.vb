@@ -26,6 +26,14 @@ Public Class ScriptExplorer
         AddScriptDialog.Show()
     End Sub
 
+    Private Sub OpenFile_Click(sender As Object, e As EventArgs) Handles OpenFile.Click
+        KuiperOpenFile.Show()
+    End Sub
+
+    Private Sub Save_Click(sender As Object, e As EventArgs) Handles Save.Click
+        Kuiper.Save.PerformClick()
+    End Sub
+
     Private Sub ScriptExplorer_Load(sender As Object, e As EventArgs) Handles Me.Load
         If Directory.Exists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\KuiperStudio\scripts\") = False Then
 
