@@ -69,7 +69,7 @@ Public Class EditorTests
                     Dim strip = CType(window.Controls("WindowControlBox"), ToolStrip)
                     ' With no window manager on the display, a shown window reads back as Normal.
                     strip.Items("MinimizeWindow").PerformClick()
-                    Assert.Equal(FormWindowState.Minimized, window.WindowState)
+                    Assert.True(window.WindowState = FormWindowState.Minimized, window.Name)
                     window.WindowState = FormWindowState.Normal
                     window.Show()
                     strip.Items("CloseWindow").PerformClick()

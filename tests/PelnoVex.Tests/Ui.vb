@@ -23,7 +23,7 @@ Module Ui
         End Get
     End Property
 
-    ''' <summary>Closes the windows that earlier tests left open (Output only hides, as with its own close button), then runs the body on the forms' thread.</summary>
+    ''' <summary>Starts from new forms: closes the windows that earlier tests left open and the editor, which most tests never show; then runs the body on the forms' thread.</summary>
     Sub Run(body As Action)
         If Worker.ThreadState = ThreadState.Unstarted Then
             Worker.IsBackground = True
@@ -35,8 +35,9 @@ Module Ui
             Steps.Add(Sub()
                           Try
                               For Each window In Application.OpenForms.Cast(Of Form).ToArray()
-                                  If window Is Forms.Output Then window.Hide() Else window.Close()
+                                  window.Close()
                               Next
+                              Forms.Kuiper = Nothing
                               body()
                           Catch ex As Exception
                               failure = ExceptionDispatchInfo.Capture(ex)
