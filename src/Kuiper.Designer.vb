@@ -60,7 +60,7 @@ Partial Class Kuiper
         Me.ClearButtonLabel.AutoSize = True
         Me.ClearButtonLabel.BackColor = System.Drawing.Color.FromArgb(CType(CType(40, Byte), Integer), CType(CType(40, Byte), Integer), CType(CType(40, Byte), Integer))
         Me.ClearButtonLabel.ForeColor = System.Drawing.Color.LightGray
-        Me.ClearButtonLabel.Location = New System.Drawing.Point(1184, 717)
+        Me.ClearButtonLabel.Location = New System.Drawing.Point(1040, 717)
         Me.ClearButtonLabel.Name = "ClearButtonLabel"
         Me.ClearButtonLabel.Size = New System.Drawing.Size(43, 13)
         Me.ClearButtonLabel.TabIndex = 8
@@ -283,7 +283,7 @@ Partial Class Kuiper
         '
         Me.ClearButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(40, Byte), Integer), CType(CType(40, Byte), Integer), CType(CType(40, Byte), Integer))
         Me.ClearButton.BackgroundImage = My.Resources.Resources.Button
-        Me.ClearButton.Location = New System.Drawing.Point(1167, 713)
+        Me.ClearButton.Location = New System.Drawing.Point(1023, 713)
         Me.ClearButton.Name = "ClearButton"
         Me.ClearButton.Size = New System.Drawing.Size(75, 23)
         Me.ClearButton.TabIndex = 7

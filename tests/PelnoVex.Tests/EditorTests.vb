@@ -55,6 +55,7 @@ Public Class EditorTests
     Sub ClearButtonAndItsLabelClearTheOutput()
         Run(Sub()
                 For Each target As Control In {Forms.Kuiper.ClearButton, Forms.Kuiper.ClearButtonLabel}
+                    Assert.True(Forms.Kuiper.ClientRectangle.Contains(target.Bounds), target.Name)
                     Script("print: a")
                     Click(target)
                     Assert.Equal("", Forms.Output.OutputBox.Text)
