@@ -67,6 +67,18 @@ Public Class Kuiper
     End Sub
 
     ''' <summary>
+    ''' Stands in for VBMath.Rnd in this class: a value in [0, 1) from the cryptographic generator,
+    ''' so Orangepass's credentials are neither repeated at each start nor worked out from the others.
+    ''' </summary>
+    Private Function Rnd() As Single
+        Dim bytes(3) As Byte
+        Using generator = System.Security.Cryptography.RandomNumberGenerator.Create()
+            generator.GetBytes(bytes)
+        End Using
+        Return CSng((BitConverter.ToUInt32(bytes, 0) >> 8) / 16777216)
+    End Function
+
+    ''' <summary>
     ''' Each call overwrites the password field. The new value joins PRV numbers as decimal text, so
     ''' PRV1 = 12 and PRV2 = 345 give "12345345..." in the first branch.
     ''' </summary>
@@ -183,14 +195,16 @@ Public Class Kuiper
     ''' runs.
     ''' </summary>
     Private Sub RunCode_Click(sender As Object, e As EventArgs) Handles RunCode.Click
+        ' A run started during a wait refills CodeList, so this run reads its own copy.
+        Dim codeLines() As String = InputBox.Lines
         CodeList.Items.Clear()
-        CodeList.Items.AddRange(InputBox.Lines)
+        CodeList.Items.AddRange(codeLines)
 
         OutputBox.Clear()
         Output.Show()
 
-        For i = 0 To CodeList.Items.Count - 1 Step 1
-            Dim cl_i As String = CStr(CodeList.Items.Item(i))
+        For i = 0 To codeLines.Length - 1 Step 1
+            Dim cl_i As String = codeLines(i)
             Dim words() As String = Split(cl_i, " ")
 
             If words(0) = "write:" Then
@@ -249,9 +263,9 @@ Public Class Kuiper
                 End If
             End If
 
-            ' Close returns, so the loop still goes on with the remaining lines.
             If words(0) = "exit." Then
                 Close()
+                Exit For
             End If
 
             If words(0) = "setVariable:" Then
@@ -300,7 +314,7 @@ Public Class Kuiper
                         Dim usern As String = password
                         Call Orangepass()
                         Dim passw As String = password
-                        client.Credentials = New NetworkCredential(passw, usern)
+                        client.Credentials = New NetworkCredential(usern, passw)
                         client.DownloadFile(words(2), words(3))
                     ElseIf words(1) = "manuel" Then
                         ' words(4) is the user name and words(5) the password.
@@ -314,13 +328,17 @@ Public Class Kuiper
 
             If words(0) = "writeImage:" Then
                 ' This replaces whatever the user had on the clipboard, and Paste inserts at
-                ' OutputBox's caret.
-                Clipboard.SetImage(Image.FromFile(words(1)))
+                ' OutputBox's caret. The clipboard keeps a copy, so the file is let go at once.
+                Using img = Image.FromFile(words(1))
+                    Clipboard.SetImage(New Bitmap(img))
+                End Using
                 OutputBox.Paste()
             End If
 
             If words(0) = "printImage:" Then
-                Clipboard.SetImage(Image.FromFile(words(1)))
+                Using img = Image.FromFile(words(1))
+                    Clipboard.SetImage(New Bitmap(img))
+                End Using
                 OutputBox.Paste()
                 OutputBox.AppendText(vbNewLine)
             End If

@@ -36,11 +36,17 @@ Public Class KuiperOpenFile
         Dim openFile As String
         openFile = FileLocationBox.Text
 
-        ' True lets the reader pick the encoding from a byte order mark.
-        Using streamReader As New StreamReader(openFile, True)
-            currentFileContents = streamReader.ReadToEnd
+        ' True lets the reader pick the encoding from a byte order mark. A path that cannot be read
+        ' is reported, and the editor keeps its text.
+        Try
+            Using streamReader As New StreamReader(openFile, True)
+                currentFileContents = streamReader.ReadToEnd
 
-        End Using
+            End Using
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Dosya açılamadı", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        End Try
 
         Kuiper.InputBox.Text = currentFileContents
         currentFile = openFile

@@ -3,7 +3,7 @@ Public NotInheritable Class KuiperSplashScreen
 #Region "Açık Kontrol Menüsü"
     Private Sub KuiperSplashScreen_MouseDown(sender As Object, e As MouseEventArgs) Handles MyBase.MouseDown
         If e.Button = MouseButtons.Left Then
-            Me.Capture = False
+            CType(sender, Control).Capture = False
             ' Posing the press as a caption click lets the borderless splash be dragged.
             Dim message As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Me.Handle, &HA1, New System.IntPtr(2), System.IntPtr.Zero)
             Me.DefWndProc(message)

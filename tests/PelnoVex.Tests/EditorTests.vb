@@ -12,6 +12,21 @@ Public Class EditorTests
                 Assert.Equal({"print: a", "print: b", "print: c"}, Forms.Kuiper.InputBox.Lines)
                 Assert.Equal("Kuiper Studio - " & file, Forms.Kuiper.WindowLabel.Text)
                 Assert.Equal(file, Forms.Kuiper.Backvar.Text)
+                ' A path that cannot be read shows a message box, which the timer reads and closes.
+                Dim shown As String = Nothing
+                Using closer As New Timer With {.Interval = 100}
+                    AddHandler closer.Tick, Sub()
+                                                For Each box In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Text = "Dosya açılamadı").ToArray()
+                                                    shown = box.Text
+                                                    box.Close()
+                                                Next
+                                            End Sub
+                    closer.Start()
+                    Forms.KuiperOpenFile.FileLocationBox.Text = file & ".yok"
+                    Click(Forms.KuiperOpenFile.OFBLabel)
+                End Using
+                Assert.Equal("Dosya açılamadı", shown)
+                Assert.Equal({"print: a", "print: b", "print: c"}, Forms.Kuiper.InputBox.Lines)
             End Sub)
     End Sub
 

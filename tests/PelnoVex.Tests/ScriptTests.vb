@@ -46,7 +46,7 @@ Public Class ScriptTests
             server.Prefixes.Add(url)
             server.Start()
             Dim serving = Task.Run(Sub()
-                                       Do While seen.Count < 2
+                                       Do While seen.Count < 3
                                            Dim context = server.GetContext()
                                            If context.User Is Nothing Then
                                                context.Response.StatusCode = 401
@@ -60,9 +60,13 @@ Public Class ScriptTests
                                        Loop
                                    End Sub)
             Run(Sub()
+                    ' Rnd(-1) and Randomize(1) put VBMath's sequence at one fixed point, as each start of the program does.
+                    Rnd(-1) : Randomize(1)
                     Assert.Equal("", Script("downloadFile: manuel " & url & "a.txt " & folder & "/a.txt ali gizli",
                                             "downloadFile: orangepass " & url & "b.txt " & folder & "/b.txt"))
-                    Assert.StartsWith("!HATA!: ""downloadFile:""", Script("downloadFile: ftp " & url & " " & folder & "/c.txt"))
+                    Rnd(-1) : Randomize(1)
+                    Assert.Equal("", Script("downloadFile: orangepass " & url & "c.txt " & folder & "/c.txt"))
+                    Assert.StartsWith("!HATA!: ""downloadFile:""", Script("downloadFile: ftp " & url & " " & folder & "/d.txt"))
                 End Sub)
             Assert.True(serving.Wait(5000))
         End Using
@@ -71,6 +75,7 @@ Public Class ScriptTests
         Assert.Matches("^-?[0-9][-0-9]*$", seen(1).Name)
         Assert.Matches("^-?[0-9][-0-9]*$", seen(1).Password)
         Assert.Equal("veri 2", File.ReadAllText(Path.Combine(folder, "b.txt")))
+        Assert.NotEqual(seen(1).Name & " " & seen(1).Password, seen(2).Name & " " & seen(2).Password)
     End Sub
 
     <Fact>
@@ -93,7 +98,7 @@ Public Class ScriptTests
         Run(Sub()
                 Dim editor = Forms.Kuiper
                 editor.Show()
-                Script("exit.")
+                Assert.Equal("", Script("exit.", "print: sonra"))
                 Assert.True(editor.IsDisposed)
             End Sub)
     End Sub
