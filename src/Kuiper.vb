@@ -66,15 +66,14 @@ Public Class Kuiper
         ClearButton_Click(sender, e)
     End Sub
 
+    Private Shared ReadOnly generator As System.Security.Cryptography.RandomNumberGenerator = System.Security.Cryptography.RandomNumberGenerator.Create()
     ''' <summary>
     ''' Stands in for VBMath.Rnd in this class: a value in [0, 1) from the cryptographic generator,
     ''' so Orangepass's credentials are neither repeated at each start nor worked out from the others.
     ''' </summary>
     Private Function Rnd() As Single
         Dim bytes(3) As Byte
-        Using generator = System.Security.Cryptography.RandomNumberGenerator.Create()
-            generator.GetBytes(bytes)
-        End Using
+        generator.GetBytes(bytes)
         Return CSng((BitConverter.ToUInt32(bytes, 0) >> 8) / 16777216)
     End Function
 
