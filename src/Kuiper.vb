@@ -202,9 +202,8 @@ Public Class Kuiper
         OutputBox.Clear()
         Output.Show()
 
-        For i = 0 To codeLines.Length - 1 Step 1
-            Dim cl_i As String = codeLines(i)
-            Dim words() As String = Split(cl_i, " ")
+        For i = 0 To codeLines.Length - 1
+            Dim words() As String = Split(codeLines(i), " ")
 
             If words(0) = "write:" Then
                 OutputBox.Text += (words(1))
