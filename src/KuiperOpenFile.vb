@@ -12,11 +12,9 @@ Public Class KuiperOpenFile
             Me.WindowControlBox.Capture = False
             ' WM_NCLBUTTONDOWN with HTCAPTION makes the press act as a caption click, so the
             ' borderless form moves.
-            Dim message As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Me.Handle, &HA1, New System.IntPtr(2), System.IntPtr.Zero)
+            Dim message As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero)
             Me.DefWndProc(message)
-            Return
         End If
-        Return
     End Sub
 
     Private Sub CloseWindow_Click(sender As Object, e As EventArgs) Handles CloseWindow.Click

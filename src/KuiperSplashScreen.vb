@@ -5,9 +5,8 @@ Public NotInheritable Class KuiperSplashScreen
         If e.Button = MouseButtons.Left Then
             CType(sender, Control).Capture = False
             ' Posing the press as a caption click lets the borderless splash be dragged.
-            Dim message As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Me.Handle, &HA1, New System.IntPtr(2), System.IntPtr.Zero)
+            Dim message As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero)
             Me.DefWndProc(message)
-            Return
         End If
     End Sub
 
