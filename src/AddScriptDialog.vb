@@ -32,16 +32,16 @@ Public Class AddScriptDialog
             ' File.Create replaces any file of the same name.
             creator = File.Create(path)
             ' GetBytes never adds the byte-order mark, so the file has none.
-            Dim writer As Byte() = New UTF8Encoding(True).GetBytes(ScriptBox.Text)
-            creator.Write(writer, 0, writer.Length)
+            Dim info As Byte() = New UTF8Encoding(True).GetBytes(ScriptBox.Text)
+            creator.Write(info, 0, info.Length)
             creator.Close()
             SaveFileWarning.Show()
         Else
             path = My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\KuiperStudio\scripts\" + FileNameBox.Text + ".txt"
             Dim creator As FileStream
             creator = File.Create(path)
-            Dim writer As Byte() = New UTF8Encoding(True).GetBytes(ScriptBox.Text)
-            creator.Write(writer, 0, writer.Length)
+            Dim info As Byte() = New UTF8Encoding(True).GetBytes(ScriptBox.Text)
+            creator.Write(info, 0, info.Length)
             creator.Close()
             SaveFileWarning.Show()
         End If
