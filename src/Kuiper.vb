@@ -268,7 +268,6 @@ Public Class Kuiper
 
             If words(0) = "setVariable:" Then
                 If words(1) = "randomNumber" Then
-                    Randomize()
                     ' Rnd is in [0, 1), so rand is always between 1 and 9. An existing name is
                     ' overwritten.
                     Dim rand As Integer = CInt(Int((9 * Rnd()) + 1))
